@@ -149,6 +149,7 @@ Public Class frmMain
 		Me.Controls.Add(invoer)
 
 		invoer.Show()
+		invoer.SendToBack()
     End Sub
     '----------------------------------------------------------menuitems----------------------------------------------------------
     Private Sub NieuwToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NieuwToolStripMenuItem1.Click
@@ -268,6 +269,7 @@ Public Class frmMain
         overhoren.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Controls.Add(overhoren)
         overhoren.Show()
+        overhoren.SendToBack()
         ' The file menu and toolbar are hidden during the quiz; stoppenMetOverHoren shows them
         ' again.
         NieuwToolStripMenuItem.Visible = False
@@ -313,6 +315,7 @@ Public Class frmMain
         Me.Controls.Add(invoer)
 
         invoer.Show()
+        invoer.SendToBack()
         NieuwToolStripMenuItem.Visible = True
         ToolStrip1.Visible = True
         OverhorenToolStripMenuItem.Enabled = True
@@ -332,6 +335,7 @@ Public Class frmMain
         overhoren.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Controls.Add(overhoren)
         overhoren.Show()
+        overhoren.SendToBack()
     End Sub
     ''' <summary>
     ''' Starts a new quiz that asks only the given words.
@@ -344,6 +348,7 @@ Public Class frmMain
         overhoren.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Controls.Add(overhoren)
         overhoren.Show()
+        overhoren.SendToBack()
     End Sub
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         frmAbout.ShowDialog()
