@@ -22,7 +22,7 @@ Public Class bewerkenDialog
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Try
 
-            ' Empty text changes nothing, but the dialog still hides.
+            ' Empty text changes nothing, but the dialog still closes.
             If welkeBewerking = False And TextBox1.Text <> "" Then 'begrip bewerken
                 If frmMain.invoer.lbxVertaling.Items.Count > 0 Then
 
@@ -31,19 +31,19 @@ Public Class bewerkenDialog
                     'oude info dat begrip ophalen
                     begripzinOriginele = woordenlijst(frmMain.invoer.lbxTeOverhorenWoord.SelectedItem)
 
-                    '2. oude key verwijderen
+                    '2. nieuwe key toevoegen met dat/die vertalingen; een bestaand woord stopt hier, voor er iets verwijderd is
+                    woordenlijst.Add(TextBox1.Text, begripzinOriginele)
+
+                    '3. oude key verwijderen
                     woordenlijst.Remove(frmMain.invoer.lbxTeOverhorenWoord.SelectedItem)
                     frmMain.invoer.lbxTeOverhorenWoord.Items.Remove(frmMain.invoer.lbxTeOverhorenWoord.SelectedItem)
-
-                    '3. nieuwe key toevoegen met dat/die vertalingen
-                    woordenlijst.Add(TextBox1.Text, begripzinOriginele)
                     frmMain.invoer.lbxTeOverhorenWoord.Items.Add(TextBox1.Text)
                 Else
                     ' Without translations in the list box, the renamed word gets Nothing as its
                     ' value instead of the old list.
+                    woordenlijst.Add(TextBox1.Text, Nothing)
                     woordenlijst.Remove(frmMain.invoer.lbxTeOverhorenWoord.SelectedItem)
                     frmMain.invoer.lbxTeOverhorenWoord.Items.Remove(frmMain.invoer.lbxTeOverhorenWoord.SelectedItem)
-                    woordenlijst.Add(TextBox1.Text, Nothing)
                     frmMain.invoer.lbxTeOverhorenWoord.Items.Add(TextBox1.Text)
                 End If
 
@@ -72,20 +72,20 @@ Public Class bewerkenDialog
 
             End If
 
-            Me.Hide()
+            Me.Close()
 
         Catch ex As System.ArgumentException
             ' The ArgumentException is read as the new word already being a key in woordenlijst;
-            ' the dialog still hides.
+            ' the old word is still there, and the dialog still closes.
             MsgBox("dit te vertalen woord bestaat al..")
-            Me.Hide()
+            Me.Close()
 
         End Try
 
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
