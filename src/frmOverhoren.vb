@@ -21,9 +21,9 @@ Public Class frmOverhoren
         Next
         'als ze niet schudden voor verwijderen verwijderd er regelmatig
         For Each hetibul As String In werktijdelijk
-            ' Words whose list of translations is Nothing are dropped, because overhoren reads
-            ' Count on that list.
-            If woordenlijst(hetibul) Is Nothing Then
+            ' Words whose list of translations is Nothing, or empty as after reading "%word" from a
+            ' file, are dropped, because overhoren needs at least one translation.
+            If woordenlijst(hetibul) Is Nothing OrElse woordenlijst(hetibul).Count = 0 Then
                 woordenlijst.Remove(hetibul)
             End If
 
