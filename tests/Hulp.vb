@@ -22,6 +22,8 @@ Public Module Dialogs
         For Each actie In acties
             antwoorden.Enqueue(actie)
         Next
+        ' A dialog form that is shown again (a default instance) is a new dialog to answer.
+        beantwoord.RemoveAll(Function(f) Not f.Visible)
         poller.Start()
     End Sub
 
@@ -32,7 +34,7 @@ Public Module Dialogs
     ''' <summary>Types a full path into a file dialog and presses its Save or Open button.</summary>
     Public Function Bestand(ByVal pad As String, ByVal knopTekst As String) As Action(Of Form)
         Return Sub(f)
-                   Alle(f).OfType(Of ComboBox)().First().Text = pad
+                   Alle(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pad
                    Knop(f, knopTekst).PerformClick()
                End Sub
     End Function
@@ -82,7 +84,15 @@ Public Module Dialogs
             dialoog.Close()
         Else
             ' Posted, so that a dialog that this action opens is answered by the next tick.
-            dialoog.BeginInvoke(antwoorden.Dequeue(), dialoog)
+            Dim actie = antwoorden.Dequeue()
+            dialoog.BeginInvoke(New Action(Sub()
+                                               Try
+                                                   actie(dialoog)
+                                               Catch ex As Exception
+                                                   Onverwacht.Add(dialoog.Text & ": " & ex.ToString())
+                                                   dialoog.Close()
+                                               End Try
+                                           End Sub))
         End If
     End Sub
 End Module
