@@ -272,9 +272,9 @@ Public Class frmInvoer
             woordenlijst(lbxTeOverhorenWoord.SelectedItem) = tijdelijkearray
             ' deze procedure volt dezelfde lijn als bij verwijderen van een te vertalingen woord.
             lbxVertaling.SelectedIndex = teverwijderenindex - 1
-
-            wijzigingenAangebracht = True
         End If
+        ' Also removing the last translation is a change to save.
+        wijzigingenAangebracht = True
 
         ' deze procedure zorgt ervoor dat al onze actie op de lijstbox direkt wordt geupdate
         refresher()

@@ -135,8 +135,10 @@ Public Class InvoerTests
         Invoer.cmdVertalingVerwijderen.PerformClick()
         Assert.That(woordenlijst("b"), [Is].EqualTo({"2"}))
         Assert.That(Invoer.lbxVertaling.SelectedItem, [Is].EqualTo("2"))
+        wijzigingenAangebracht = False
         Invoer.cmdVertalingVerwijderen.PerformClick()
         Assert.That(woordenlijst("b"), [Is].Null)
+        Assert.That(wijzigingenAangebracht, "removing the last translation is a change")
         Assert.That(Invoer.cmdVertalingVerwijderen.Enabled Or Invoer.cmdVertalingBewerken.Enabled, [Is].False)
 
         Invoer.cmdTeOverhorenWoordVerwijderen.PerformClick()
