@@ -70,10 +70,13 @@ Public Class printen
                 e.Graphics.MeasureString(regelX, font, sizeLinks, linkeKolom, lettersLinks, regelsLinks)
 
 
-                For Each gewijsItem As String In kolomGewijs
-                    gevraagdTekst += gewijsItem
-                    gevraagdTekst += vbNewLine
-                Next
+                ' A word without translations has Nothing as its list and gets an empty right column.
+                If Not kolomGewijs Is Nothing Then
+                    For Each gewijsItem As String In kolomGewijs
+                        gevraagdTekst += gewijsItem
+                        gevraagdTekst += vbNewLine
+                    Next
+                End If
 
                 Dim lettersRechts As Integer
                 Dim regelsRechts As Integer

@@ -57,11 +57,12 @@ Public Class StartTests
     <Test> Public Sub Afdrukken_WoordenLinksVertalingenRechtsMetKop()
         VoerIn("huis", "house", "home")
         VoerIn("boom", "tree")
+        VoerIn("kaal")
         Dim bladen = Paginas(Afdrukken(Sub() Hoofd.AfdrukkenToolStripMenuItem.PerformClick()))
 
         Assert.That(bladen.Count, [Is].EqualTo(1))
         Dim blad = bladen(0)
-        Assert.That(blad.Keys, Has.Member("developped").And.Member("Voorbeeld"))
+        Assert.That(blad.Keys, Has.Member("developped").And.Member("Voorbeeld").And.Member("kaal"))
         For Each woord In {"huis", "boom"}
             For Each vertaling In {"house", "home", "tree"}
                 Assert.That(blad(woord), [Is].LessThan(blad(vertaling)))
