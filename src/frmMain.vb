@@ -90,8 +90,8 @@ Public Class frmMain
         Dim sw As IO.StreamWriter
 
         Try
-             'als er woorden zijn
-            If currentfile <> "" And woordenlijst.Keys.Count > 0 Then
+            ' An empty list is written too, so deleting every word and saving empties the file.
+            If currentfile <> "" Then
                 sw = IO.File.CreateText(currentfile)
                 sw.Write(maakString(woordenlijst.Keys))
                 sw.Close()
@@ -115,8 +115,9 @@ Public Class frmMain
                 sw.Write(maakString(gevraagd))
                 sw.Close()
                 OpslaanToolStripMenuItem.Enabled = True
+                ' Cancelling the dialog saves nothing, so the changes stay marked.
+                wijzigingenAangebracht = False
             End If
-            wijzigingenAangebracht = False
         Catch
             MsgBox("Er is helaas een onbekende fout opgetreden, probeer het opnieuw of waarschuw de systeembeheerder..")
         End Try
@@ -153,10 +154,14 @@ Public Class frmMain
     End Sub
     '----------------------------------------------------------menuitems----------------------------------------------------------
     Private Sub NieuwToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NieuwToolStripMenuItem1.Click
-        opslaanJaNeeCancel()
+        If opslaanJaNeeCancel() Then Exit Sub
         nieuw()
     End Sub
-    Private Sub opslaanJaNeeCancel()
+    ''' <summary>
+    ''' True when the user chose Cancel, or chose Yes and the changes were not saved; the caller
+    ''' then stops.
+    ''' </summary>
+    Private Function opslaanJaNeeCancel() As Boolean
         Dim dr As DialogResult
 
         'vragen als woorden en wijzigingen
@@ -172,15 +177,18 @@ Public Class frmMain
                     'opslaan
                     opslaan()
                 End If
+                opslaanJaNeeCancel = wijzigingenAangebracht
             ElseIf dr = DialogResult.No Then
                 'gewoon hoepsika
             ElseIf dr = DialogResult.Cancel Then
                 'cancelen
+                opslaanJaNeeCancel = True
             End If
         End If
-    End Sub
+    End Function
     ''' <summary>
-    ''' Choosing Cancel sets e.Cancel, which keeps the window open. Yes and No let it close.
+    ''' Choosing Cancel sets e.Cancel, which keeps the window open, and so does Yes when nothing was
+    ''' saved. No lets it close.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Dim dr As DialogResult
@@ -198,6 +206,7 @@ Public Class frmMain
                     'opslaan
                     opslaan()
                 End If
+                e.Cancel = wijzigingenAangebracht
             ElseIf dr = DialogResult.No Then
                 'gewoon hoepsika
             ElseIf dr = DialogResult.Cancel Then
@@ -228,8 +237,8 @@ Public Class frmMain
         Dim sr As IO.StreamReader
 
         ' The user is asked about unsaved changes before the open dialog appears, while the old
-        ' list still exists.
-        opslaanJaNeeCancel()
+        ' list still exists; Cancel stops here.
+        If opslaanJaNeeCancel() Then Exit Sub
         strBestand.InitialDirectory = "c:\"
         'open dialog
         If strBestand.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -362,7 +371,7 @@ Public Class frmMain
     '----------------------------------------------------------toolstripbuttons----------------------------------------------
 
     Private Sub toolStripNieuw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toolStripNieuw.Click
-        opslaanJaNeeCancel()
+        If opslaanJaNeeCancel() Then Exit Sub
         nieuw()
     End Sub
 

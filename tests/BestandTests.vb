@@ -33,6 +33,10 @@ Public Class BestandTests
         Invoer.cmdTeOverhorenWoordVerwijderen.PerformClick()
         Hoofd.OpslaanToolStripMenuItem.PerformClick()
         Assert.That(IO.File.ReadAllText(pad), [Is].EqualTo("%huis$house"))
+
+        Invoer.cmdTeOverhorenWoordVerwijderen.PerformClick()
+        Hoofd.OpslaanToolStripMenuItem.PerformClick()
+        Assert.That(IO.File.ReadAllText(pad), [Is].Empty)
         Assert.That(wijzigingenAangebracht, [Is].False)
     End Sub
 

@@ -4,10 +4,13 @@ Public Class InvoerTests
 
     <Test> Public Sub Nieuw_VraagtOmOpTeSlaanEnToontEenLeegInvoerscherm()
         VoerIn("huis", "house")
+        Antwoord(Klik("Cancel"))
+        Hoofd.toolStripNieuw.PerformClick()
+        Assert.That(woordenlijst.Count, [Is].EqualTo(1), "Cancel keeps the list")
         Antwoord(Klik("No"))
         Hoofd.NieuwToolStripMenuItem1.PerformClick()
 
-        Assert.That(Meldingen, [Is].EqualTo({"Wilt u opslaan?"}))
+        Assert.That(Meldingen, [Is].EqualTo({"Wilt u opslaan?", "Wilt u opslaan?"}))
         Assert.That(woordenlijst.Count, [Is].EqualTo(0))
         Assert.That(Invoer.lbxTeOverhorenWoord.Items, [Is].Empty)
         Assert.That(Invoer.Parent, [Is].SameAs(Hoofd))

@@ -116,10 +116,15 @@ Public Class StartTests
         Assert.That(Hoofd.Visible And Not Hoofd.IsDisposed)
         Assert.That(woordenlijst.Count, [Is].EqualTo(1))
 
+        ' Yes, then cancelling the save dialog, saves nothing: the window stays open.
+        Antwoord(Klik("Yes"), Klik("Cancel"))
+        Hoofd.Close()
+        Assert.That(Hoofd.Visible And Not Hoofd.IsDisposed)
+
         Dim venster = Hoofd
         Antwoord(Klik("No"))
         venster.Close()
-        Assert.That(Meldingen, [Is].EqualTo({"Wilt u opslaan?", "Wilt u opslaan?"}))
+        Assert.That(Meldingen, [Is].EqualTo({"Wilt u opslaan?", "Wilt u opslaan?", "Wilt u opslaan?"}))
         Assert.That(venster.IsDisposed)
     End Sub
 End Class
