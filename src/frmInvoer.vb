@@ -260,8 +260,14 @@ Public Class frmInvoer
             ' dit wordt gedaan door hem leeg te laten
             woordenlijst(lbxTeOverhorenWoord.SelectedItem) = Nothing
             ' als de te vertalen woorden geen inhoud meer bevatten is er geen mogelijkheid meer tot overhoren, deze knop wordt dus uitgezet
-            frmMain.OverhorenToolStripMenuItem.Enabled = False
-            frmMain.ToolStripoverhoren.Enabled = False
+            Dim nogVertalingen As Boolean = False
+            For Each vertalingen As ArrayList In woordenlijst.Values
+                If vertalingen IsNot Nothing AndAlso vertalingen.Count > 0 Then nogVertalingen = True
+            Next
+            If Not nogVertalingen Then
+                frmMain.OverhorenToolStripMenuItem.Enabled = False
+                frmMain.ToolStripoverhoren.Enabled = False
+            End If
             ' er mogen ook geen items meer verwijderd worden in de lijstbox
             cmdVertalingVerwijderen.Enabled = False
             ' tot slot mag hij ook niet meer bewerkt worden

@@ -141,6 +141,7 @@ Public Class InvoerTests
         wijzigingenAangebracht = False
         Invoer.cmdVertalingVerwijderen.PerformClick()
         Assert.That(woordenlijst("b"), [Is].Null)
+        Assert.That(Hoofd.OverhorenToolStripMenuItem.Enabled And Hoofd.ToolStripoverhoren.Enabled, "a still has a translation")
         Assert.That(wijzigingenAangebracht, "removing the last translation is a change")
         Assert.That(Invoer.cmdVertalingVerwijderen.Enabled Or Invoer.cmdVertalingBewerken.Enabled, [Is].False)
 
