@@ -138,15 +138,21 @@ Public Class printen
         e.Graphics.DrawString(gewijs, font, Brushes.Black, kolomNaamRechts, rechteKolom)
 
         ' Fixed positions in printer units, independent of the page margins.
-        e.Graphics.DrawString("woordjes leren 3.0, developped by Jan Voorbeeld", New Font("Verdana", 8, FontStyle.Italic), Brushes.Black, 90, 40)
+        Dim kopFont As New Font("Verdana", 8, FontStyle.Italic)
+        e.Graphics.DrawString("woordjes leren 3.0, developped by Jan Voorbeeld", kopFont, Brushes.Black, 90, 40)
 
-        e.Graphics.DrawLine(New Pen(Color.Black, 1), 90, 70, 750, 70)
+        e.Graphics.DrawLine(Pens.Black, 90, 70, 750, 70)
 
 
-        e.Graphics.DrawLine(New Pen(Color.Black, 1), 90, 1120, 750, 1120)
-        e.Graphics.DrawString("pagina " + CStr(paginanummer), New Font("Verdana", 8, FontStyle.Italic), Brushes.Black, 90, 1130)
-        If letters < gevraagdwoord.Length Then
+        e.Graphics.DrawLine(Pens.Black, 90, 1120, 750, 1120)
+        e.Graphics.DrawString("pagina " + CStr(paginanummer), kopFont, Brushes.Black, 90, 1130)
+        kopFont.Dispose()
+        font.Dispose()
+        ' Another page follows while either column still has text; the column that is done
+        ' goes on empty. Both start again from the beginning only when both are done.
+        If letters < gevraagdwoord.Length Or gewijsLetters < vertaling.Length Then
             gevraagdwoord = gevraagdwoord.Substring(letters)
+            vertaling = vertaling.Substring(gewijsLetters)
 
             e.HasMorePages = True
             vorigeregelX = False
@@ -156,19 +162,8 @@ Public Class printen
             e.HasMorePages = False
 
             gevraagdwoord = gevraagdOrgineel
-            vorigeregelX = True
-        End If
-        If gewijsLetters < vertaling.Length Then
-            vertaling = vertaling.Substring(gewijsLetters)
-
-            e.HasMorePages = True
-
-        Else
-            e.HasMorePages = False
-
-
             vertaling = vertalingOrgineel
-
+            vorigeregelX = True
         End If
 
 
