@@ -366,7 +366,7 @@ Public Class frmMain
         frmInstellingen.ShowDialog()
     End Sub
     Private Sub AfdrukkenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AfdrukkenToolStripMenuItem.Click
-        printen.h(woordenlijst.Keys)
+        printen.afdrukken(woordenlijst.Keys)
     End Sub
     '----------------------------------------------------------toolstripbuttons----------------------------------------------
 
@@ -380,7 +380,7 @@ Public Class frmMain
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        printen.h(woordenlijst.Keys)
+        printen.afdrukken(woordenlijst.Keys)
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click

@@ -8,7 +8,7 @@ Public Class printen
     ''' Shows the print dialog and prints the given words. Any exception is shown in a message box
     ''' instead of being raised.
     ''' </summary>
-    Public Sub h(ByVal gevraagd As ICollection)
+    Public Sub afdrukken(ByVal gevraagd As ICollection)
 
         Me.gevraagd = gevraagd
         Try
@@ -16,13 +16,11 @@ Public Class printen
             paginanummer = 1
             PrintDocument1.DefaultPageSettings = Me.pSettings
             PrintDialog1.Document = PrintDocument1
-            Dim DlgResult As DialogResult = PrintDialog1.ShowDialog()
-
-            If (DlgResult = DialogResult.OK) Then PrintDocument1.Print()
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
 
         Catch ex As Exception
             MessageBox.Show("Error printing." _
-             & Chr(13) & Chr(10) + ex.ToString)
+             & vbCrLf + ex.ToString)
         End Try
 
 
@@ -36,7 +34,7 @@ Public Class printen
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Static, so it keeps its value between PrintPage calls. True means the next page starts a
         ' job and rebuilds both column texts from gevraagd.
-        Static vorigeregelX As Boolean = True
+        Static nieuweAfdruk As Boolean = True
 
         Dim linkeKolom, rechteKolom As StringFormat
         linkeKolom = New StringFormat
@@ -55,7 +53,7 @@ Public Class printen
         linkeKolom.Trimming = StringTrimming.Word
         rechteKolom.Trimming = StringTrimming.Word
 
-        If vorigeregelX Then
+        If nieuweAfdruk Then
             gevraagdwoord = ""
             vertaling = ""
             For Each regelX As String In Me.gevraagd
@@ -155,7 +153,7 @@ Public Class printen
             vertaling = vertaling.Substring(gewijsLetters)
 
             e.HasMorePages = True
-            vorigeregelX = False
+            nieuweAfdruk = False
 
 
         Else
@@ -163,7 +161,7 @@ Public Class printen
 
             gevraagdwoord = gevraagdOrgineel
             vertaling = vertalingOrgineel
-            vorigeregelX = True
+            nieuweAfdruk = True
         End If
 
 
