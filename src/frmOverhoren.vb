@@ -16,15 +16,15 @@ Public Class frmOverhoren
     Private Sub verwijderZonderVertaling()
         Dim werktijdelijk As New ArrayList
         ' Copies the words first so entries can be removed from woordenlijst while looping.
-        For Each hetibulwerktijdelijk As String In Me.teoverhorenwoorden
-            werktijdelijk.Add(hetibulwerktijdelijk)
+        For Each woord As String In Me.teoverhorenwoorden
+            werktijdelijk.Add(woord)
         Next
         'als ze niet schudden voor verwijderen verwijderd er regelmatig
-        For Each hetibul As String In werktijdelijk
+        For Each woord As String In werktijdelijk
             ' Words whose list of translations is Nothing, or empty as after reading "%word" from a
             ' file, are dropped, because overhoren needs at least one translation.
-            If woordenlijst(hetibul) Is Nothing OrElse woordenlijst(hetibul).Count = 0 Then
-                woordenlijst.Remove(hetibul)
+            If woordenlijst(woord) Is Nothing OrElse woordenlijst(woord).Count = 0 Then
+                woordenlijst.Remove(woord)
             End If
 
         Next
@@ -33,15 +33,15 @@ Public Class frmOverhoren
     Private Function schudden() As String()
         Dim rndGetallen As New Random
         Dim schuddenArray(Me.teoverhorenwoorden.Count - 1) As String
-        Dim dummy As Integer = 0
+        Dim plaats As Integer = 0
         For Each woordbasis As String In Me.teoverhorenwoorden
             Do
                 ' Retries until it hits a free slot, so each word takes exactly one random
                 ' position; this needs Count to equal the number of enumerated words, or the loop
                 ' never ends.
-                dummy = rndGetallen.Next(0, Me.teoverhorenwoorden.Count)
-            Loop Until schuddenArray(dummy) Is Nothing
-            schuddenArray(dummy) = woordbasis
+                plaats = rndGetallen.Next(0, Me.teoverhorenwoorden.Count)
+            Loop Until schuddenArray(plaats) Is Nothing
+            schuddenArray(plaats) = woordbasis
         Next
         Return schuddenArray
     End Function
