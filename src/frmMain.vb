@@ -191,28 +191,7 @@ Public Class frmMain
     ''' saved. No lets it close.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Dim dr As DialogResult
-
-        'vragen als woorden en wijzigingen
-        If woordenlijst.Keys.Count > 0 And wijzigingenAangebracht Then
-            'vragen om op te slaan
-            dr = MessageBox.Show("Wilt u opslaan?", "opslaan", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
-            If dr = DialogResult.Yes Then
-                'opslaan
-                If currentfile = "" Then
-                    'opslaan als
-                    opslaanals(woordenlijst.Keys)
-                Else
-                    'opslaan
-                    opslaan()
-                End If
-                e.Cancel = wijzigingenAangebracht
-            ElseIf dr = DialogResult.No Then
-                'gewoon hoepsika
-            ElseIf dr = DialogResult.Cancel Then
-                e.Cancel = True
-            End If
-        End If
+        e.Cancel = opslaanJaNeeCancel()
     End Sub
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ToolStripoverhoren.Enabled = False
